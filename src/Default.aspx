@@ -1,0 +1,5 @@
+<%@ Page Theme="LightBlueTheme" %>
+<html>
+<head runat="server"><title>LightBlueTheme</title></head>
+<body></body>
+</html>
